@@ -1,0 +1,51 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBox96 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox97 As System.Windows.Forms.TextBox
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents TextBox90 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox91 As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBox45 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox46 As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBox92 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox93 As System.Windows.Forms.TextBox
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents TextBox86 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox87 As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBox43 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox44 As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBox88 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox89 As System.Windows.Forms.TextBox
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents TextBox82 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox83 As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBox41 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox42 As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBox84 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox85 As System.Windows.Forms.TextBox
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents TextBox78 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox79 As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBox39 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox40 As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBox80 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox81 As System.Windows.Forms.TextBox
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents TextBox74 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox75 As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBox37 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox38 As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBox76 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox77 As System.Windows.Forms.TextBox
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents TextBox110 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox111 As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBox55 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox56 As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBox112 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox113 As System.Windows.Forms.TextBox
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents TextBox106 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox107 As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,59 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CheckBox53 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox54 As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBox108 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox109 As System.Windows.Forms.TextBox
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents TextBox102 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox103 As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBox51 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox52 As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBox104 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox105 As System.Windows.Forms.TextBox
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents TextBox98 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox99 As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBox49 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox50 As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBox100 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox101 As System.Windows.Forms.TextBox
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents TextBox114 As System.Windows.Forms.TextBox
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox57 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox58 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox59 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox60 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox61 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox62 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox63 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox64 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox65 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox66 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox67 As System.Windows.Forms.CheckBox
+
+End Class

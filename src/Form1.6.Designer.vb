@@ -1,0 +1,50 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CheckBox68 As CheckBox
+    Friend WithEvents CheckBox69 As CheckBox
+    Friend WithEvents CheckBox70 As CheckBox
+    Friend WithEvents CheckBox71 As CheckBox
+    Friend WithEvents CheckBox72 As CheckBox
+    Friend WithEvents CheckBox73 As CheckBox
+    Friend WithEvents CheckBox74 As CheckBox
+    Friend WithEvents CheckBox75 As CheckBox
+    Friend WithEvents CheckBox76 As CheckBox
+    Friend WithEvents CheckBox77 As CheckBox
+    Friend WithEvents CheckBox78 As CheckBox
+    Friend WithEvents CheckBox79 As CheckBox
+    Friend WithEvents CheckBox80 As CheckBox
+    Friend WithEvents CheckBox81 As CheckBox
+    Friend WithEvents CheckBox82 As CheckBox
+    Friend WithEvents CheckBox83 As CheckBox
+    Friend WithEvents CheckBox84 As CheckBox
+    Friend WithEvents Label57 As Label
+    Friend WithEvents Label58 As Label
+    Friend WithEvents Label59 As Label
+    Friend WithEvents TextBox115 As TextBox
+    Friend WithEvents TextBox116 As TextBox
+    Friend WithEvents Label60 As Label
+    Friend WithEvents Label61 As Label
+    Friend WithEvents TextBox117 As TextBox
+    Friend WithEvents TextBox118 As TextBox
+    Friend WithEvents TextBox119 As TextBox
+    Friend WithEvents TextBox120 As TextBox
+    Friend WithEvents TextBox121 As TextBox
+    Friend WithEvents TextBox122 As TextBox
+    Friend WithEvents TextBox123 As TextBox
+    Friend WithEvents TextBox124 As TextBox
+    Friend WithEvents TextBox125 As TextBox
+    Friend WithEvents TextBox126 As TextBox
+    Friend WithEvents TextBox127 As TextBox
+    Friend WithEvents TextBox128 As TextBox
+    Friend WithEvents TextBox129 As TextBox
+    Friend WithEvents TextBox130 As TextBox
+    Friend WithEvents TextBox131 As TextBox
+    Friend WithEvents TextBox132 As TextBox
+    Friend WithEvents TextBox133 As TextBox
+    Friend WithEvents TextBox134 As TextBox
+    Friend WithEvents TextBox135 As TextBox
+    Friend WithEvents TextBox136 As TextBox
+    Friend WithEvents TextBox137 As TextBox
+    Friend WithEvents TextBox138 As TextBox
+End Class

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Help (Button6) and About (a click on Label51).
+''' Help (Button6), About (a click on Label51) and the hint on Analyze (Label62).
 ''' </summary>
 Public Class HelpTests
 
@@ -9,6 +9,24 @@ Public Class HelpTests
         Assert.True(Forms.Form4.Visible)
         Assert.Contains("シフト・キー", Forms.Form4.TextBox1.Text)
         Assert.Contains("Shift + Analyze", Forms.Form4.TextBox1.Text)
+    End Sub
+
+    <Fact>
+    Sub HintShowsItsTextWhileTheMouseIsOverAnalyze()
+        Dim f As Form1 = Start()
+        Dim raise = Sub(name As String) GetType(Control).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.Button1, {EventArgs.Empty})
+        raise("OnMouseEnter")
+        Assert.True(f.Label62.Visible)
+        f.Button1.Text = "Preview"
+        raise("OnMouseLeave")
+        Assert.False(f.Label62.Visible)
+        Assert.Equal("Analyze", f.Button1.Text)
+        ' The start's Main hands this on before Form1 is made; Mono draws no text in a label
+        ' measured no higher than one line of its font.
+        Application.SetCompatibleTextRenderingDefault(GetType(Global.Frame_Q.My.MyApplication).GetProperty("UseCompatibleTextRendering", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing))
+        Using started As New Form1
+            Assert.True(started.Label62.PreferredSize.Height > started.Label62.Font.Height)
+        End Using
     End Sub
 
     <Fact>

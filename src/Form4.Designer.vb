@@ -2,9 +2,6 @@
 Partial Class Form4
     Inherits System.Windows.Forms.Form
 
-    'Windows フォーム デザイナーで必要です。
-    Private components As System.ComponentModel.IContainer
-
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
         Me.TextBox1 = New System.Windows.Forms.TextBox()

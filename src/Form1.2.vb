@@ -89,11 +89,13 @@ Partial Public Class Form1
     ''' Sets the first coordinate of node 3, which can only exist once node 2 does (x(1,2) &gt;= 0).
     ''' A negative x(1,k) marks node k as absent, and -10 is the value this form writes for that.
     ''' Val reads only the leading number, so empty or non-numeric text gives 0, which counts as a
-    ''' present node at coordinate 0.
+    ''' present node at coordinate 0. Text that starts with "-" (a negative number being typed) is
+    ''' not stored until it reads below 0.
     ''' </summary>
     Private Sub TextBox13_TextChanged(sender As Object, e As EventArgs) Handles TextBox13.TextChanged
         If x(1, 2) >= 0 Then
             If Val(TextBox13.Text) >= 0 Then
+                If TextBox13.Text.StartsWith("-") Then Exit Sub
                 x(1, 3) = Val(TextBox13.Text)
                 ' The node count only grows here. Entering node 3 while node is already 7 leaves
                 ' it at 7, so the count tracks the highest node entered.
@@ -208,6 +210,7 @@ Partial Public Class Form1
     Private Sub TextBox17_TextChanged(sender As Object, e As EventArgs) Handles TextBox17.TextChanged
         If x(1, 3) >= 0 Then
             If Val(TextBox17.Text) >= 0 Then
+                If TextBox17.Text.StartsWith("-") Then Exit Sub
                 x(1, 4) = Val(TextBox17.Text)
                 If node < 4 Then
                     node = 4
@@ -306,6 +309,7 @@ Partial Public Class Form1
     Private Sub TextBox21_TextChanged(sender As Object, e As EventArgs) Handles TextBox21.TextChanged
         If x(1, 4) >= 0 Then
             If Val(TextBox21.Text) >= 0 Then
+                If TextBox21.Text.StartsWith("-") Then Exit Sub
                 x(1, 5) = Val(TextBox21.Text)
                 If node < 5 Then
                     node = 5
@@ -404,6 +408,7 @@ Partial Public Class Form1
     Private Sub TextBox25_TextChanged(sender As Object, e As EventArgs) Handles TextBox25.TextChanged
         If x(1, 5) >= 0 Then
             If Val(TextBox25.Text) >= 0 Then
+                If TextBox25.Text.StartsWith("-") Then Exit Sub
                 x(1, 6) = Val(TextBox25.Text)
                 If node < 6 Then
                     node = 6
@@ -502,6 +507,7 @@ Partial Public Class Form1
     Private Sub TextBox29_TextChanged(sender As Object, e As EventArgs) Handles TextBox29.TextChanged
         If x(1, 6) >= 0 Then
             If Val(TextBox29.Text) >= 0 Then
+                If TextBox29.Text.StartsWith("-") Then Exit Sub
                 x(1, 7) = Val(TextBox29.Text)
                 If node < 7 Then
                     node = 7
@@ -600,6 +606,7 @@ Partial Public Class Form1
     Private Sub TextBox33_TextChanged(sender As Object, e As EventArgs) Handles TextBox33.TextChanged
         If x(1, 7) >= 0 Then
             If Val(TextBox33.Text) >= 0 Then
+                If TextBox33.Text.StartsWith("-") Then Exit Sub
                 x(1, 8) = Val(TextBox33.Text)
                 If node < 8 Then
                     node = 8
@@ -697,6 +704,7 @@ Partial Public Class Form1
     Private Sub TextBox37_TextChanged(sender As Object, e As EventArgs) Handles TextBox37.TextChanged
         If x(1, 8) >= 0 Then
             If Val(TextBox37.Text) >= 0 Then
+                If TextBox37.Text.StartsWith("-") Then Exit Sub
                 x(1, 9) = Val(TextBox37.Text)
                 If node < 9 Then
                     node = 9
@@ -795,6 +803,7 @@ Partial Public Class Form1
     Private Sub TextBox41_TextChanged(sender As Object, e As EventArgs) Handles TextBox41.TextChanged
         If x(1, 9) >= 0 Then
             If Val(TextBox41.Text) >= 0 Then
+                If TextBox41.Text.StartsWith("-") Then Exit Sub
                 x(1, 10) = Val(TextBox41.Text)
                 If node < 10 Then
                     node = 10
@@ -892,6 +901,7 @@ Partial Public Class Form1
     Private Sub TextBox45_TextChanged(sender As Object, e As EventArgs) Handles TextBox45.TextChanged
         If x(1, 10) >= 0 Then
             If Val(TextBox45.Text) >= 0 Then
+                If TextBox45.Text.StartsWith("-") Then Exit Sub
                 x(1, 11) = Val(TextBox45.Text)
                 If node < 11 Then
                     node = 11

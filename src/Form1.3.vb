@@ -94,6 +94,7 @@ Partial Public Class Form1
             ' enters node 12 at 0 rather than removing it. Only a negative number removes the
             ' node.
             If Val(TextBox49.Text) >= 0 Then
+                If TextBox49.Text.StartsWith("-") Then Exit Sub
                 x(1, 12) = Val(TextBox49.Text)
                 ' The count only ever rises in this branch. Re-entering node 12 while later nodes
                 ' exist leaves node at its higher value.
@@ -200,6 +201,7 @@ Partial Public Class Form1
     Private Sub TextBox53_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox53.TextChanged
         If x(1, 12) >= 0 Then
             If Val(TextBox53.Text) >= 0 Then
+                If TextBox53.Text.StartsWith("-") Then Exit Sub
                 x(1, 13) = Val(TextBox53.Text)
                 If node < 13 Then
                     node = 13
@@ -291,6 +293,7 @@ Partial Public Class Form1
     Private Sub TextBox57_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox57.TextChanged
         If x(1, 13) >= 0 Then
             If Val(TextBox57.Text) >= 0 Then
+                If TextBox57.Text.StartsWith("-") Then Exit Sub
                 x(1, 14) = Val(TextBox57.Text)
                 If node < 14 Then
                     node = 14
@@ -381,6 +384,7 @@ Partial Public Class Form1
     Private Sub TextBox61_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox61.TextChanged
         If x(1, 14) >= 0 Then
             If Val(TextBox61.Text) >= 0 Then
+                If TextBox61.Text.StartsWith("-") Then Exit Sub
                 x(1, 15) = Val(TextBox61.Text)
                 If node < 15 Then
                     node = 15
@@ -471,6 +475,7 @@ Partial Public Class Form1
     Private Sub TextBox65_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox65.TextChanged
         If x(1, 15) >= 0 Then
             If Val(TextBox65.Text) >= 0 Then
+                If TextBox65.Text.StartsWith("-") Then Exit Sub
                 x(1, 16) = Val(TextBox65.Text)
                 If node < 16 Then
                     node = 16
@@ -561,6 +566,7 @@ Partial Public Class Form1
     Private Sub TextBox69_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox69.TextChanged
         If x(1, 16) >= 0 Then
             If Val(TextBox69.Text) >= 0 Then
+                If TextBox69.Text.StartsWith("-") Then Exit Sub
                 x(1, 17) = Val(TextBox69.Text)
                 If node < 17 Then
                     node = 17
@@ -651,6 +657,7 @@ Partial Public Class Form1
     Private Sub TextBox73_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox73.TextChanged
         If x(1, 17) >= 0 Then
             If Val(TextBox73.Text) >= 0 Then
+                If TextBox73.Text.StartsWith("-") Then Exit Sub
                 x(1, 18) = Val(TextBox73.Text)
                 If node < 18 Then
                     node = 18
@@ -741,6 +748,7 @@ Partial Public Class Form1
     Private Sub TextBox77_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox77.TextChanged
         If x(1, 18) >= 0 Then
             If Val(TextBox77.Text) >= 0 Then
+                If TextBox77.Text.StartsWith("-") Then Exit Sub
                 x(1, 19) = Val(TextBox77.Text)
                 If node < 19 Then
                     node = 19
@@ -831,6 +839,7 @@ Partial Public Class Form1
     Private Sub TextBox81_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox81.TextChanged
         If x(1, 19) >= 0 Then
             If Val(TextBox81.Text) >= 0 Then
+                If TextBox81.Text.StartsWith("-") Then Exit Sub
                 x(1, 20) = Val(TextBox81.Text)
                 If node < 20 Then
                     node = 20

@@ -99,9 +99,10 @@ Partial Public Class Form1
         ' A row becomes editable only after the row before it has a non-negative coordinate. This
         ' keeps the active nodes contiguous.
         If x(1, 20) >= 0 Then
-            ' Typing "-5" passes through "-" first, which Val reads as 0. That briefly activates
-            ' the row before the negative value clears it.
+            ' Typing "-5" passes through "-" first, which Val reads as 0. A leading "-" stores
+            ' nothing, so a refusal below still has the old coordinate to put back.
             If Val(TextBox85.Text) >= 0 Then
+                If TextBox85.Text.StartsWith("-") Then Exit Sub
                 x(1, 21) = Val(TextBox85.Text)
                 ' The node count only grows here. Editing an earlier row's coordinate leaves a
                 ' higher count untouched.
@@ -225,6 +226,7 @@ Partial Public Class Form1
 
 
             If Val(TextBox89.Text) >= 0 Then
+                If TextBox89.Text.StartsWith("-") Then Exit Sub
                 x(1, 22) = Val(TextBox89.Text)
                 If node < 22 Then
                     node = 22
@@ -326,6 +328,7 @@ Partial Public Class Form1
     Private Sub TextBox93_TextChanged(sender As Object, e As EventArgs) Handles TextBox93.TextChanged
         If x(1, 22) >= 0 Then
             If Val(TextBox93.Text) >= 0 Then
+                If TextBox93.Text.StartsWith("-") Then Exit Sub
                 x(1, 23) = Val(TextBox93.Text)
                 If node < 23 Then
                     node = 23
@@ -426,6 +429,7 @@ Partial Public Class Form1
 
 
             If Val(TextBox97.Text) >= 0 Then
+                If TextBox97.Text.StartsWith("-") Then Exit Sub
                 x(1, 24) = Val(TextBox97.Text)
                 If node < 24 Then
                     node = 24
@@ -527,6 +531,7 @@ Partial Public Class Form1
 
 
             If Val(TextBox101.Text) >= 0 Then
+                If TextBox101.Text.StartsWith("-") Then Exit Sub
                 x(1, 25) = Val(TextBox101.Text)
                 If node < 25 Then
                     node = 25
@@ -628,6 +633,7 @@ Partial Public Class Form1
 
 
             If Val(TextBox105.Text) >= 0 Then
+                If TextBox105.Text.StartsWith("-") Then Exit Sub
                 x(1, 26) = Val(TextBox105.Text)
                 If node < 26 Then
                     node = 26
@@ -730,6 +736,7 @@ Partial Public Class Form1
 
 
             If Val(TextBox109.Text) >= 0 Then
+                If TextBox109.Text.StartsWith("-") Then Exit Sub
                 x(1, 27) = Val(TextBox109.Text)
                 If node < 27 Then
                     node = 27

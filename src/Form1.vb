@@ -243,6 +243,7 @@ Partial Public Class Form1
         e.Graphics.DrawLine(blueline, 30, 80, 90, 20)
         e.Graphics.DrawLine(blueline, 90, 80, 90, 20)
         e.Graphics.DrawLine(blueline, 30, 20, 150, 20)
+        blueline.Dispose()
     End Sub
 
     Private Sub Form1_DragEnter(sender As Object, e As DragEventArgs) Handles MyBase.DragEnter
@@ -358,7 +359,7 @@ Partial Public Class Form1
         If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Dim DatFile As TextWriter
             DatFile = My.Computer.FileSystem.OpenTextFileWriter(SaveFileDialog1.FileName, False, System.Text.Encoding.Default)
-            Programpath = SaveFileDialog1.InitialDirectory
+            Programpath = Path.GetDirectoryName(SaveFileDialog1.FileName)
             LastFile = Path.GetFileName(SaveFileDialog1.FileName)
             Label59.Text = "[" & LastFile & "]"
 
@@ -404,6 +405,7 @@ Partial Public Class Form1
     Private Sub TextBox5_TextChanged(sender As Object, e As EventArgs) Handles TextBox5.TextChanged
         ' The x of node 1 may not be negative; a negative entry restores the stored value.
         If Val(TextBox5.Text) >= 0 Then
+            If TextBox5.Text.StartsWith("-") Then Exit Sub
             x(1, 1) = Val(TextBox5.Text)
         Else
             TextBox5.Text = CSng(x(1, 1))
@@ -465,6 +467,7 @@ Partial Public Class Form1
             Exit Sub
         End If
         If Val(TextBox9.Text) >= 0 Then
+            If TextBox9.Text.StartsWith("-") Then Exit Sub
             x(1, 2) = Val(TextBox9.Text)
             ' A valid node 2 raises the node count to at least 2 and never lowers a larger count.
             If node < 2 Then node = 2

@@ -147,6 +147,7 @@ Public Class Form2
                 g.DrawEllipse(Pens.Black, h.X - 5, h.Y - 5, 10, 10)
             End If
         Next
+        framepen.Dispose()
         For k = 1 To node
             p = screenpoint(x(1, k), x(2, k))
             g.DrawString(k, Font, Brushes.Black, p.X + 5, p.Y - 22)

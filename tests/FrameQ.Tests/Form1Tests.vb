@@ -41,6 +41,11 @@ Public Class Form1Tests
         ' Node 2 cannot go while node 3 is there; node 3 can.
         f.TextBox9.Text = "-1"
         Assert.Equal(4.0, x(1, 2))
+        ' Typed key by key, "-0.5" passes through "-", "-0" and "-0." on its way.
+        For Each typed In {"-", "-0", "-0.", "-0.5"}
+            f.TextBox9.Text = typed
+        Next
+        Assert.Equal({4.0, 4.0}, {x(1, 2), Val(f.TextBox9.Text)})
         f.TextBox13.Text = "-1"
         Assert.Equal(2, node)
         Assert.Equal("2", f.TextBox114.Text)

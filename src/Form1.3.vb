@@ -13,7 +13,7 @@ Partial Public Class Form1
             ' Puts the stored value back instead of accepting what was typed. Setting Text raises
             ' TextChanged again, but the gate still fails and the same text is written, so the
             ' second pass changes nothing.
-            TextBox44.Text = CStr(x(2, 11))
+            TextBox44.Text = x(2, 11)
         End If
     End Sub
     ''' <summary>
@@ -26,14 +26,14 @@ Partial Public Class Form1
             ' box therefore stores a load of 0 rather than keeping the old value.
             force(31) = Val(TextBox43.Text)
         Else
-            TextBox43.Text = CStr(force(31))
+            TextBox43.Text = force(31)
         End If
     End Sub
     Private Sub TextBox42_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox42.TextChanged
         If x(1, 11) >= 0 Then
             force(32) = Val(TextBox42.Text)
         Else
-            TextBox42.Text = CStr(force(32))
+            TextBox42.Text = force(32)
         End If
     End Sub
 
@@ -41,7 +41,7 @@ Partial Public Class Form1
         If x(1, 11) >= 0 Then
             force(33) = Val(TextBox125.Text)
         Else
-            TextBox125.Text = CStr((force(33)))
+            TextBox125.Text = force(33)
         End If
     End Sub
     ''' <summary>
@@ -103,14 +103,14 @@ Partial Public Class Form1
                 End If
                 ' TextBox114 shows the running node count. It is rewritten even when the count did
                 ' not change.
-                TextBox114.Text = CStr(node)
+                TextBox114.Text = node
             Else
                 ' A negative entry asks to remove node 12. It is refused while node 13 exists,
                 ' because removing a middle node would leave node 13 without its predecessor.
                 If x(1, 13) >= 0 Then
                     ' Restores the stored coordinate. The re-raised TextChanged sees a value of
                     ' zero or more and stores the same value again.
-                    TextBox49.Text = CStr(CSng(x(1, 12)))
+                    TextBox49.Text = CSng(x(1, 12))
                 Else
                     ' Node 12 is the last entered node here, so the count drops back to 11. x(1,
                     ' 12) is reset to -10, the value this screen uses for a node not entered.
@@ -119,7 +119,7 @@ Partial Public Class Form1
                     ' and finishes the reset before this one continues, so node and x(1, 12) end
                     ' with the same values either way.
                     TextBox49.Text = "-10"
-                    TextBox114.Text = CStr(node)
+                    TextBox114.Text = node
                     x(1, 12) = -10
                 End If
             End If
@@ -137,28 +137,28 @@ Partial Public Class Form1
         If x(1, 12) >= 0 Then
             x(2, 12) = Val(TextBox48.Text)
         Else
-            TextBox48.Text = CStr(x(2, 12))
+            TextBox48.Text = x(2, 12)
         End If
     End Sub
     Private Sub TextBox47_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox47.TextChanged
         If x(1, 12) >= 0 Then
             force(34) = Val(TextBox47.Text)
         Else
-            TextBox47.Text = CStr(force(34))
+            TextBox47.Text = force(34)
         End If
     End Sub
     Private Sub TextBox46_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox46.TextChanged
         If x(1, 12) >= 0 Then
             force(35) = Val(TextBox46.Text)
         Else
-            TextBox46.Text = CStr(force(35))
+            TextBox46.Text = force(35)
         End If
     End Sub
     Private Sub TextBox126_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox126.TextChanged
         If x(1, 12) >= 0 Then
             force(36) = Val(TextBox126.Text)
         Else
-            TextBox126.Text = CStr((force(36)))
+            TextBox126.Text = force(36)
         End If
     End Sub
     Private Sub CheckBox24_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox24.CheckedChanged
@@ -206,14 +206,14 @@ Partial Public Class Form1
                 If node < 13 Then
                     node = 13
                 End If
-                TextBox114.Text = CStr(node)
+                TextBox114.Text = node
             Else
                 If x(1, 14) >= 0 Then
-                    TextBox53.Text = CStr(CSng(x(1, 13)))
+                    TextBox53.Text = CSng(x(1, 13))
                 Else
                     node = 12
                     TextBox53.Text = "-10"
-                    TextBox114.Text = CStr(node)
+                    TextBox114.Text = node
                     x(1, 13) = -10
                 End If
             End If
@@ -229,28 +229,28 @@ Partial Public Class Form1
         If x(1, 13) >= 0 Then
             x(2, 13) = Val(TextBox52.Text)
         Else
-            TextBox52.Text = CStr(x(2, 13))
+            TextBox52.Text = x(2, 13)
         End If
     End Sub
     Private Sub TextBox51_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox51.TextChanged
         If x(1, 13) >= 0 Then
             force(37) = Val(TextBox51.Text)
         Else
-            TextBox51.Text = CStr(force(37))
+            TextBox51.Text = force(37)
         End If
     End Sub
     Private Sub TextBox50_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox50.TextChanged
         If x(1, 13) >= 0 Then
             force(38) = Val(TextBox50.Text)
         Else
-            TextBox50.Text = CStr(force(38))
+            TextBox50.Text = force(38)
         End If
     End Sub
     Private Sub TextBox127_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox127.TextChanged
         If x(1, 13) >= 0 Then
             force(39) = Val(TextBox127.Text)
         Else
-            TextBox127.Text = CStr((force(39)))
+            TextBox127.Text = force(39)
         End If
     End Sub
     Private Sub CheckBox26_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox26.CheckedChanged
@@ -298,14 +298,14 @@ Partial Public Class Form1
                 If node < 14 Then
                     node = 14
                 End If
-                TextBox114.Text = CStr(node)
+                TextBox114.Text = node
             Else
                 If x(1, 15) >= 0 Then
-                    TextBox57.Text = CStr(CSng(x(1, 14)))
+                    TextBox57.Text = CSng(x(1, 14))
                 Else
                     node = 13
                     TextBox57.Text = "-10"
-                    TextBox114.Text = CStr(node)
+                    TextBox114.Text = node
                     x(1, 14) = -10
                 End If
             End If
@@ -320,28 +320,28 @@ Partial Public Class Form1
         If x(1, 14) >= 0 Then
             x(2, 14) = Val(TextBox56.Text)
         Else
-            TextBox56.Text = CStr(x(2, 14))
+            TextBox56.Text = x(2, 14)
         End If
     End Sub
     Private Sub TextBox55_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox55.TextChanged
         If x(1, 14) >= 0 Then
             force(40) = Val(TextBox55.Text)
         Else
-            TextBox55.Text = CStr(force(40))
+            TextBox55.Text = force(40)
         End If
     End Sub
     Private Sub TextBox54_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox54.TextChanged
         If x(1, 14) >= 0 Then
             force(41) = Val(TextBox54.Text)
         Else
-            TextBox54.Text = CStr(force(41))
+            TextBox54.Text = force(41)
         End If
     End Sub
     Private Sub TextBox128_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox128.TextChanged
         If x(1, 14) >= 0 Then
             force(42) = Val(TextBox128.Text)
         Else
-            TextBox128.Text = CStr((force(42)))
+            TextBox128.Text = force(42)
         End If
     End Sub
     Private Sub CheckBox28_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox28.CheckedChanged
@@ -389,14 +389,14 @@ Partial Public Class Form1
                 If node < 15 Then
                     node = 15
                 End If
-                TextBox114.Text = CStr(node)
+                TextBox114.Text = node
             Else
                 If x(1, 16) >= 0 Then
-                    TextBox61.Text = CStr(CSng(x(1, 15)))
+                    TextBox61.Text = CSng(x(1, 15))
                 Else
                     node = 14
                     TextBox61.Text = "-10"
-                    TextBox114.Text = CStr(node)
+                    TextBox114.Text = node
                     x(1, 15) = -10
                 End If
             End If
@@ -411,28 +411,28 @@ Partial Public Class Form1
         If x(1, 15) >= 0 Then
             x(2, 15) = Val(TextBox60.Text)
         Else
-            TextBox60.Text = CStr(x(2, 15))
+            TextBox60.Text = x(2, 15)
         End If
     End Sub
     Private Sub TextBox59_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox59.TextChanged
         If x(1, 15) >= 0 Then
             force(43) = Val(TextBox59.Text)
         Else
-            TextBox59.Text = CStr(force(43))
+            TextBox59.Text = force(43)
         End If
     End Sub
     Private Sub TextBox58_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox58.TextChanged
         If x(1, 15) >= 0 Then
             force(44) = Val(TextBox58.Text)
         Else
-            TextBox58.Text = CStr(force(44))
+            TextBox58.Text = force(44)
         End If
     End Sub
     Private Sub TextBox129_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox129.TextChanged
         If x(1, 15) >= 0 Then
             force(45) = Val(TextBox129.Text)
         Else
-            TextBox129.Text = CStr((force(45)))
+            TextBox129.Text = force(45)
         End If
     End Sub
     Private Sub CheckBox30_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox30.CheckedChanged
@@ -480,14 +480,14 @@ Partial Public Class Form1
                 If node < 16 Then
                     node = 16
                 End If
-                TextBox114.Text = CStr(node)
+                TextBox114.Text = node
             Else
                 If x(1, 17) >= 0 Then
-                    TextBox65.Text = CStr(CSng(x(1, 16)))
+                    TextBox65.Text = CSng(x(1, 16))
                 Else
                     node = 15
                     TextBox65.Text = "-10"
-                    TextBox114.Text = CStr(node)
+                    TextBox114.Text = node
                     x(1, 16) = -10
                 End If
             End If
@@ -502,28 +502,28 @@ Partial Public Class Form1
         If x(1, 16) >= 0 Then
             x(2, 16) = Val(TextBox64.Text)
         Else
-            TextBox64.Text = CStr(x(2, 16))
+            TextBox64.Text = x(2, 16)
         End If
     End Sub
     Private Sub TextBox63_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox63.TextChanged
         If x(1, 16) >= 0 Then
             force(46) = Val(TextBox63.Text)
         Else
-            TextBox63.Text = CStr(force(46))
+            TextBox63.Text = force(46)
         End If
     End Sub
     Private Sub TextBox62_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox62.TextChanged
         If x(1, 16) >= 0 Then
             force(47) = Val(TextBox62.Text)
         Else
-            TextBox62.Text = CStr(force(47))
+            TextBox62.Text = force(47)
         End If
     End Sub
     Private Sub TextBox130_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox130.TextChanged
         If x(1, 16) >= 0 Then
             force(48) = Val(TextBox130.Text)
         Else
-            TextBox130.Text = CStr((force(48)))
+            TextBox130.Text = force(48)
         End If
     End Sub
     Private Sub CheckBox32_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox32.CheckedChanged
@@ -571,14 +571,14 @@ Partial Public Class Form1
                 If node < 17 Then
                     node = 17
                 End If
-                TextBox114.Text = CStr(node)
+                TextBox114.Text = node
             Else
                 If x(1, 18) >= 0 Then
-                    TextBox69.Text = CStr(CSng(x(1, 17)))
+                    TextBox69.Text = CSng(x(1, 17))
                 Else
                     node = 16
                     TextBox69.Text = "-10"
-                    TextBox114.Text = CStr(node)
+                    TextBox114.Text = node
                     x(1, 17) = -10
                 End If
             End If
@@ -593,28 +593,28 @@ Partial Public Class Form1
         If x(1, 17) >= 0 Then
             x(2, 17) = Val(TextBox68.Text)
         Else
-            TextBox68.Text = CStr(x(2, 17))
+            TextBox68.Text = x(2, 17)
         End If
     End Sub
     Private Sub TextBox67_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox67.TextChanged
         If x(1, 17) >= 0 Then
             force(49) = Val(TextBox67.Text)
         Else
-            TextBox67.Text = CStr(force(49))
+            TextBox67.Text = force(49)
         End If
     End Sub
     Private Sub TextBox66_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox66.TextChanged
         If x(1, 17) >= 0 Then
             force(50) = Val(TextBox66.Text)
         Else
-            TextBox66.Text = CStr(force(50))
+            TextBox66.Text = force(50)
         End If
     End Sub
     Private Sub TextBox131_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox131.TextChanged
         If x(1, 17) >= 0 Then
             force(51) = Val(TextBox131.Text)
         Else
-            TextBox131.Text = CStr((force(51)))
+            TextBox131.Text = force(51)
         End If
     End Sub
     Private Sub CheckBox34_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox34.CheckedChanged
@@ -662,14 +662,14 @@ Partial Public Class Form1
                 If node < 18 Then
                     node = 18
                 End If
-                TextBox114.Text = CStr(node)
+                TextBox114.Text = node
             Else
                 If x(1, 19) >= 0 Then
-                    TextBox73.Text = CStr(CSng(x(1, 18)))
+                    TextBox73.Text = CSng(x(1, 18))
                 Else
                     node = 17
                     TextBox73.Text = "-10"
-                    TextBox114.Text = CStr(node)
+                    TextBox114.Text = node
                     x(1, 18) = -10
                 End If
             End If
@@ -684,28 +684,28 @@ Partial Public Class Form1
         If x(1, 18) >= 0 Then
             x(2, 18) = Val(TextBox72.Text)
         Else
-            TextBox72.Text = CStr(x(2, 18))
+            TextBox72.Text = x(2, 18)
         End If
     End Sub
     Private Sub TextBox71_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox71.TextChanged
         If x(1, 18) >= 0 Then
             force(52) = Val(TextBox71.Text)
         Else
-            TextBox71.Text = CStr(force(52))
+            TextBox71.Text = force(52)
         End If
     End Sub
     Private Sub TextBox70_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox70.TextChanged
         If x(1, 18) >= 0 Then
             force(53) = Val(TextBox70.Text)
         Else
-            TextBox70.Text = CStr(force(53))
+            TextBox70.Text = force(53)
         End If
     End Sub
     Private Sub TextBox132_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox132.TextChanged
         If x(1, 18) >= 0 Then
             force(54) = Val(TextBox132.Text)
         Else
-            TextBox132.Text = CStr((force(54)))
+            TextBox132.Text = force(54)
         End If
     End Sub
     Private Sub CheckBox36_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox36.CheckedChanged
@@ -753,14 +753,14 @@ Partial Public Class Form1
                 If node < 19 Then
                     node = 19
                 End If
-                TextBox114.Text = CStr(node)
+                TextBox114.Text = node
             Else
                 If x(1, 20) >= 0 Then
-                    TextBox77.Text = CStr(CSng(x(1, 19)))
+                    TextBox77.Text = CSng(x(1, 19))
                 Else
                     node = 18
                     TextBox77.Text = "-10"
-                    TextBox114.Text = CStr(node)
+                    TextBox114.Text = node
                     x(1, 19) = -10
                 End If
             End If
@@ -775,28 +775,28 @@ Partial Public Class Form1
         If x(1, 19) >= 0 Then
             x(2, 19) = Val(TextBox76.Text)
         Else
-            TextBox76.Text = CStr(x(2, 19))
+            TextBox76.Text = x(2, 19)
         End If
     End Sub
     Private Sub TextBox75_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox75.TextChanged
         If x(1, 19) >= 0 Then
             force(55) = Val(TextBox75.Text)
         Else
-            TextBox75.Text = CStr(force(55))
+            TextBox75.Text = force(55)
         End If
     End Sub
     Private Sub TextBox74_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox74.TextChanged
         If x(1, 19) >= 0 Then
             force(56) = Val(TextBox74.Text)
         Else
-            TextBox74.Text = CStr(force(56))
+            TextBox74.Text = force(56)
         End If
     End Sub
     Private Sub TextBox133_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox133.TextChanged
         If x(1, 19) >= 0 Then
             force(57) = Val(TextBox133.Text)
         Else
-            TextBox133.Text = CStr((force(57)))
+            TextBox133.Text = force(57)
         End If
     End Sub
     Private Sub CheckBox38_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox38.CheckedChanged
@@ -844,14 +844,14 @@ Partial Public Class Form1
                 If node < 20 Then
                     node = 20
                 End If
-                TextBox114.Text = CStr(node)
+                TextBox114.Text = node
             Else
                 If x(1, 21) >= 0 Then
-                    TextBox81.Text = CStr(CSng(x(1, 20)))
+                    TextBox81.Text = CSng(x(1, 20))
                 Else
                     node = 19
                     TextBox81.Text = "-10"
-                    TextBox114.Text = CStr(node)
+                    TextBox114.Text = node
                     x(1, 20) = -10
                 End If
             End If

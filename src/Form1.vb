@@ -24,9 +24,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Dim sp(2), ep(2), ff(6), fe(6) As Double, good As String
+        Dim sp(2), ep(2), ff(6), fe(6) As Double
         Dim i As Integer, ii As Integer, iii As Integer, t2 As Integer, j As Integer
-        Dim ff2 As Integer
+        Dim hingesum As Integer
         Dim yesno(1) As String
         yesno = {" ", "fixed"}
 
@@ -45,10 +45,9 @@ Partial Public Class Form1
             Exit Sub
         End If
 
-        good = Programpath & "\" & "FrmOut.csv"
         ' The CSV is overwritten on each run, in the system ANSI code page, and stays open until
         ' the end of this handler.
-        csvout = My.Computer.FileSystem.OpenTextFileWriter(good, False, System.Text.Encoding.Default)
+        csvout = My.Computer.FileSystem.OpenTextFileWriter(Programpath & "\" & "FrmOut.csv", False, System.Text.Encoding.Default)
         csvout.WriteLine("Frame-Q" & ": Output")
 
         solveit()
@@ -83,13 +82,13 @@ Partial Public Class Form1
 
         Form2.TextBox1.AppendText("変位 (m):")
         csvout.WriteLine(vbCrLf & "変位:")
-        ff2 = 0
-        ' ff2 becomes nonzero when any Hinge entry is set. It gates both the note below and the
-        ' hinge-rotation section at the end.
+        hingesum = 0
+        ' hingesum becomes nonzero when any Hinge entry is set. It gates both the note below and
+        ' the hinge-rotation section at the end.
         For i = 1 To Hinge.Length - 1
-            ff2 += Hinge(i)
+            hingesum += Hinge(i)
         Next
-        If ff2 <> 0 Then
+        If hingesum <> 0 Then
             Form2.TextBox1.AppendText(vbCrLf & " ヒンジ側の断面の回転角（たわみ角）はこのリストの一番下にある")
             csvout.WriteLine("ヒンジ側の断面の回転角（たわみ角）はこのリストの一番下にある")
         End If
@@ -154,7 +153,7 @@ Partial Public Class Form1
             csvout.WriteLine(", " & i & ", " & ccsng(fr(t2)) & ", " & ccsng(fr(t2 + 1)) & ", " & ccsng(fr(t2 + 2)))
         Next
 
-        If ff2 <> 0 Then
+        If hingesum <> 0 Then
             Form2.TextBox1.AppendText(vbCrLf & vbCrLf)
             Form2.TextBox1.AppendText("ヒンジ側の断面の回転角（たわみ角）:")
             csvout.WriteLine(vbCrLf & "ヒンジ側の断面の回転角（たわみ角）:")
@@ -206,11 +205,8 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Dim i As Integer, kkk As Integer
-        Dim good As String
-        SaveFileDialog1.FileName = Programpath & "\" & "FrmQ-$$$.dat"
-        good = SaveFileDialog1.FileName
         Dim DatFile As TextWriter
-        DatFile = My.Computer.FileSystem.OpenTextFileWriter(good, False, System.Text.Encoding.Default)
+        DatFile = My.Computer.FileSystem.OpenTextFileWriter(Programpath & "\" & "FrmQ-$$$.dat", False, System.Text.Encoding.Default)
         DatFile.WriteLine(node)
         DatFile.WriteLine(nel)
         DatFile.WriteLine(ee)
@@ -295,7 +291,7 @@ Partial Public Class Form1
         Dim i As Integer, kkk As Integer
         Dim n As String
         Dim DatFile As TextReader
-        Dim good As Integer
+        Dim comma As Integer
 
         DatFile = My.Computer.FileSystem.OpenTextFileReader(rfilename, System.Text.Encoding.Default)
 
@@ -309,34 +305,34 @@ Partial Public Class Form1
             n = DatFile.ReadLine()
             ' Every field line needs a comma. With none, InStr returns 0 and Left is given -1,
             ' which throws.
-            good = InStr(n, ",", 0)
-            x(1, i) = Val(Microsoft.VisualBasic.Left(n, good - 1))
-            x(2, i) = Val(Microsoft.VisualBasic.Mid(n, good + 1))
+            comma = InStr(n, ",", CompareMethod.Binary)
+            x(1, i) = Val(Microsoft.VisualBasic.Left(n, comma - 1))
+            x(2, i) = Val(Microsoft.VisualBasic.Mid(n, comma + 1))
         Next
         kkk = 3 * node
         For i = 1 To kkk
             n = DatFile.ReadLine()
-            good = InStr(n, ",", 0)
-            mfixed(i) = Val(Microsoft.VisualBasic.Left(n, good - 1))
-            force(i) = Val(Microsoft.VisualBasic.Mid(n, good + 1))
+            comma = InStr(n, ",", CompareMethod.Binary)
+            mfixed(i) = Val(Microsoft.VisualBasic.Left(n, comma - 1))
+            force(i) = Val(Microsoft.VisualBasic.Mid(n, comma + 1))
         Next
         For i = 1 To nel
             n = DatFile.ReadLine()
-            good = InStr(n, ",", 0)
-            nbar(1, i) = Val(Microsoft.VisualBasic.Left(n, good - 1))
-            n = Microsoft.VisualBasic.Mid(n, good + 1)
-            good = InStr(n, ",", 0)
-            nbar(2, i) = Val(Microsoft.VisualBasic.Left(n, good - 1))
-            n = Microsoft.VisualBasic.Mid(n, good + 1)
-            good = InStr(n, ",", 0)
-            Re(i) = Val(Microsoft.VisualBasic.Left(n, good - 1))
-            n = Microsoft.VisualBasic.Mid(n, good + 1)
-            good = InStr(n, ",", 0)
-            Area(i) = Val(Microsoft.VisualBasic.Left(n, good - 1))
-            n = Microsoft.VisualBasic.Mid(n, good + 1)
-            good = InStr(n, ",", 0)
-            SecI(i) = Val(Microsoft.VisualBasic.Left(n, good - 1))
-            n = Microsoft.VisualBasic.Mid(n, good + 1)
+            comma = InStr(n, ",", CompareMethod.Binary)
+            nbar(1, i) = Val(Microsoft.VisualBasic.Left(n, comma - 1))
+            n = Microsoft.VisualBasic.Mid(n, comma + 1)
+            comma = InStr(n, ",", CompareMethod.Binary)
+            nbar(2, i) = Val(Microsoft.VisualBasic.Left(n, comma - 1))
+            n = Microsoft.VisualBasic.Mid(n, comma + 1)
+            comma = InStr(n, ",", CompareMethod.Binary)
+            Re(i) = Val(Microsoft.VisualBasic.Left(n, comma - 1))
+            n = Microsoft.VisualBasic.Mid(n, comma + 1)
+            comma = InStr(n, ",", CompareMethod.Binary)
+            Area(i) = Val(Microsoft.VisualBasic.Left(n, comma - 1))
+            n = Microsoft.VisualBasic.Mid(n, comma + 1)
+            comma = InStr(n, ",", CompareMethod.Binary)
+            SecI(i) = Val(Microsoft.VisualBasic.Left(n, comma - 1))
+            n = Microsoft.VisualBasic.Mid(n, comma + 1)
             ' The last element field has no comma after it, so the remainder is read whole.
             Hinge(i) = Val(n)
         Next
